@@ -1,0 +1,51 @@
+Public Class FluxDMP
+
+    Private Sub FluxDMP_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    End Sub
+
+    ''' <summary>
+    ''' Closing only hides the form, so the instance and its controls stay usable for later
+    ''' analyses.
+    ''' </summary>
+    Private Sub FluxDMP_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        e.Cancel = True
+        Me.Hide()
+    End Sub
+
+#Region "Vérification du domaine DMP"
+    ''' <summary>
+    ''' Checks the single production address and port; the item must be added before Analyse runs.
+    ''' </summary>
+    Public Function AnalyseDomaine(ByRef myPBar As ProgressBar, ByRef iRapport As Rapport) As CheckDomaine
+        Dim myDomaine As CheckDomaine = Nothing
+        Dim myFlux As CheckFlux = Nothing
+
+        Try
+            '------------------------------------
+            '--------Analyse du DMP--------------
+            '------------------------------------
+            Dim _IsTestOK As Boolean = False
+
+            '--- Création de l'item Flux ---
+            myFlux = New CheckFlux(Me.Text, 1)
+
+            '--- Configuration des composants de l'IHM --
+            myFlux.AddItemIP(Label52, "87.255.150.215", "4334", TBx_DMP_PROD_IP, TBx_DMP_PROD_PORT, PBx_DMP_PROD_IP)
+
+            '----Lancement du test -----
+            myFlux.Analyse(Me, myPBar, iRapport)
+
+            myDomaine = myFlux
+
+        Catch ex As Exception
+            ' Callers get only the original message, as a plain Exception.
+            Throw New Exception(ex.Message)
+        End Try
+
+        Return myDomaine
+
+    End Function
+
+#End Region
+
+End Class
