@@ -130,7 +130,10 @@ Public Class Rapport
                 ' OpenFile creates or truncates the chosen file, so the report replaces any
                 ' earlier contents.
                 Dim fs As System.IO.FileStream = sfd.OpenFile()
-                Dim byteContent() As Byte = New System.Text.UTF8Encoding(True).GetBytes(Content) 'UTF-8, avec BOM
+                Dim l_encodage As New System.Text.UTF8Encoding(True) 'UTF-8, avec BOM
+                Dim bytePreamble() As Byte = l_encodage.GetPreamble()
+                fs.Write(bytePreamble, 0, bytePreamble.Length)
+                Dim byteContent() As Byte = l_encodage.GetBytes(Content)
                 fs.Write(byteContent, 0, byteContent.Length)
                 fs.Close()
             End If
