@@ -37,14 +37,7 @@ Module OutilsIHM
                 oClient.Close()
             End Try
 
-            If retour = True Then
-                iTbxIP.BackColor = Color.Green
-                NbOk += 1
-            Else
-                iTbxIP.BackColor = Color.Red
-                iPicPort.Visible = True
-                NbNok += 1
-            End If
+            RefreshResultat(retour, iTbxIP, iPicPort, NbOk, NbNok)
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
@@ -75,14 +68,7 @@ Module OutilsIHM
             System.IO.File.WriteAllLines(iURLFileName, Array.ConvertAll(oAdresses, Function(oAdresse) oAdresse.ToString()))
             retour = (oAdresses.Length > 0)
 
-            If retour = True Then
-                iTbxURL.BackColor = Color.Green
-                NbOk += 1
-            Else
-                iTbxURL.BackColor = Color.Red
-                iPicURL.Visible = True
-                NbNok += 1
-            End If
+            RefreshResultat(retour, iTbxURL, iPicURL, NbOk, NbNok)
 
         Catch ex As Exception
             Throw New Exception(ex.Message)
@@ -90,5 +76,26 @@ Module OutilsIHM
 
         Return retour
     End Function
+
+    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+    '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
+    ''' <summary>
+    ''' Colore la zone en vert (flux ouvert) ou en rouge avec son image d'alerte, et compte
+    ''' le résultat.
+    ''' </summary>
+    Private Sub RefreshResultat(ByRef iRetour As Boolean, ByRef iTbx As TextBox, ByRef iPic As PictureBox, ByRef NbOk As Integer, ByRef NbNok As Integer)
+        Try
+            If iRetour = True Then
+                iTbx.BackColor = Color.Green
+                NbOk += 1
+            Else
+                iTbx.BackColor = Color.Red
+                iPic.Visible = True
+                NbNok += 1
+            End If
+        Catch ex As Exception
+            Throw New Exception(ex.Message)
+        End Try
+    End Sub
 
 End Module
