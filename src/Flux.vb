@@ -185,6 +185,7 @@ Public Class Flux
         Catch ex As Exception
             ' Each domain catches its own errors, so this is reached only by failures outside
             ' StatutDomaine, such as building the report.
+            Me.Cursor = Cursors.Default
             MsgBox("Une erreur inattendue s'est produite pendant le traitement !", MsgBoxStyle.Critical, "Erreur !")
             Lbl_Traitement.Text = "Traitement interrompu !"
             Me.Refresh()

@@ -4,10 +4,12 @@ Public Class FluxDIAP
     End Sub
 
     Private Sub FluxDIAP_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Closing only hides the form, so the same instance and its last results can be shown
-        ' again.
-        e.Cancel = True
-        Me.Hide()
+        ' A user close only hides the form, so the same instance and its last results can be
+        ' shown again.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
     ''' <summary>

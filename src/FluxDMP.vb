@@ -8,8 +8,10 @@ Public Class FluxDMP
     ''' analyses.
     ''' </summary>
     Private Sub FluxDMP_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        e.Cancel = True
-        Me.Hide()
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
 #Region "Vérification du domaine DMP"

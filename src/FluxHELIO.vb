@@ -8,8 +8,10 @@ Public Class FluxHELIO
     ''' Closing only hides the form, keeping the instance and its controls for later analyses.
     ''' </summary>
     Private Sub FluxHELIO_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        e.Cancel = True
-        Me.Hide()
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
 #Region "Vérification du domaine HELIO"

@@ -7,9 +7,12 @@ Public Class FluxSESAM
 
     End Sub
     Private Sub FluxSESAM_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Cancelling keeps this instance and its results alive; the window is only hidden.
-        e.Cancel = True
-        Me.Hide()
+        ' On a user close, cancelling keeps this instance and its results alive; the window is
+        ' only hidden. Any other close (application exit, Windows shutdown) goes through.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 #Region "*** Gestion du test d'éligibilité ***"
     ''' <summary>
@@ -86,6 +89,7 @@ Public Class FluxSESAM
         Dim bFirefoxLibre As Boolean = False
         Try
             Label17.Visible = True
+            Call MenuFireFoxPlugIn(False)
             ' False here means the profile search threw, not that the extension is missing, so the
             ' result is greyed and marked partial.
             If Me.RchPlugFirefox(bFirefoxLibre) = True Then
@@ -212,6 +216,7 @@ Public Class FluxSESAM
                 PathFirefoxApp = PathLib
             End If
             ef = Process.Start(PathFirefoxApp, "about:addons")
+            If ef IsNot Nothing Then ef.Dispose()
 
         Catch ex As Exception
             MsgBox("Le lancement automatique de FireFox a échoué !" & vbCrLf & vbCrLf &

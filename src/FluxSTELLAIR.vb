@@ -5,10 +5,13 @@ Public Class FluxSTELLAIR
     End Sub
 
     Private Sub FluxSTELLAIR_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' Cancelling the close and hiding keeps this instance and its controls alive, so
-        ' AnalyseDomaine can still fill them after the user closes the window.
-        e.Cancel = True
-        Me.Hide()
+        ' On a user close, cancelling and hiding keeps this instance and its controls alive, so
+        ' AnalyseDomaine can still fill them after the user closes the window. Any other close
+        ' (application exit, Windows shutdown) goes through.
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
     Public Function AnalyseDomaine(ByRef myPBar As ProgressBar,

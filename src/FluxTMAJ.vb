@@ -6,8 +6,10 @@ Public Class FluxTMAJ
 
     Private Sub FluxTMAJ_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         ' Si l'utilisateur ferme la fenetre, tu masques la form et tu ne dispose meme pas
-        e.Cancel = True
-        Me.Hide()
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+        End If
     End Sub
 
     ''' <summary>

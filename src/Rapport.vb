@@ -129,13 +129,14 @@ Public Class Rapport
             If (DialogResult.OK = l_rep) Then
                 ' OpenFile creates or truncates the chosen file, so the report replaces any
                 ' earlier contents.
-                Dim fs As System.IO.FileStream = sfd.OpenFile()
-                Dim l_encodage As New System.Text.UTF8Encoding(True) 'UTF-8, avec BOM
-                Dim bytePreamble() As Byte = l_encodage.GetPreamble()
-                fs.Write(bytePreamble, 0, bytePreamble.Length)
-                Dim byteContent() As Byte = l_encodage.GetBytes(Content)
-                fs.Write(byteContent, 0, byteContent.Length)
-                fs.Close()
+                Using fs As System.IO.FileStream = sfd.OpenFile()
+                    Dim l_encodage As New System.Text.UTF8Encoding(True) 'UTF-8, avec BOM
+                    Dim bytePreamble() As Byte = l_encodage.GetPreamble()
+                    fs.Write(bytePreamble, 0, bytePreamble.Length)
+                    Dim byteContent() As Byte = l_encodage.GetBytes(Content)
+                    fs.Write(byteContent, 0, byteContent.Length)
+                    fs.Close()
+                End Using
             End If
         Catch ex As Exception
             MsgBox("Une erreur inattendue s'est produite !", MsgBoxStyle.Critical, "Erreur !")

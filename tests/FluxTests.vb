@@ -49,6 +49,11 @@ Public Class FluxTests
         oVEHIS.Close()
         Assert.False(oVEHIS.Visible)
         Assert.False(oVEHIS.IsDisposed)
+
+        '--- Sortie de l'application ou arrêt de Windows : la fermeture n'est pas annulée
+        Dim oFermeture As New FormClosingEventArgs(CloseReason.ApplicationExitCall, False)
+        GetType(Form).GetMethod("OnFormClosing", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(New FluxSTELLAIR(), New Object() {oFermeture})
+        Assert.False(oFermeture.Cancel)
     End Sub
 
 End Class
