@@ -17,7 +17,7 @@ Public Class Flux
     '=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-
     '=-=                  INITIALISATION                      =-=
     '=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-=-
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Flux_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Overrides the placeholder text set in the designer.
         Lbl_AppliVersion.Text = "Version 3.1"
