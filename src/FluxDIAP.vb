@@ -23,7 +23,6 @@ Public Class FluxDIAP
 
         Try
             'Nouveau Flux
-            Dim IsBCA As Boolean = False
             MyCheckFlux = New CheckFlux(Me.Text, 6)
 
             'Serveurs DIAPASON

@@ -26,8 +26,6 @@ Public Class FluxDMP
             '------------------------------------
             '--------Analyse du DMP--------------
             '------------------------------------
-            Dim _IsTestOK As Boolean = False
-
             '--- Création de l'item Flux ---
             myFlux = New CheckFlux(Me.Text, 1)
 

@@ -27,8 +27,6 @@ Public Class FluxHELIO
             '------------------------------------
             '--------Analyse du HELIO------------
             '------------------------------------
-            Dim _IsTestOK As Boolean = False
-
             '--- Création de l'item Flux ---
             myFlux = New CheckFlux(Me.Text, 2)
 

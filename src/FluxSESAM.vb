@@ -23,7 +23,6 @@ Public Class FluxSESAM
                                    ByRef iRapport As Rapport) As CheckDomaine
         Dim oDom As CheckDomaine = Nothing
         Dim iDom As CheckDomaine = Nothing
-        Dim bDom As Boolean = False
 
         Try
 

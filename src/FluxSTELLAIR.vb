@@ -19,7 +19,6 @@ Public Class FluxSTELLAIR
         Dim oDomaine As CheckDomaine = Nothing
         Dim oFluxHTTPS As CheckFlux = Nothing
         Try
-            Dim onoecho As Boolean = False
             oFluxHTTPS = New CheckFlux("Serveurs Solution STELLAIR (Prium4 / iWL350)", 4)
             oFluxHTTPS.AddItemIP(Lbl_STELLAIR_PROD, "203.0.113.10", "8090", TBx_STELLAIR_PROD_IP, TBx_STELLAIR_PROD_PORT, PBx_STELLAIR_PROD_IP)
             oFluxHTTPS.AddItemURL(Lbl_STELLAIR_PROD, "203.0.113.10", "terminal.service.example", OutilsIHM.PathFileURL("STELLAIR_PROD"), TBx_STELLAIR_PROD_URL, PBx_STELLAIR_PROD_URL)

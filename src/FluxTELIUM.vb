@@ -18,7 +18,6 @@ Public Class FluxTELIUM
         Dim iTestFlux As CheckFlux = Nothing
 
         Try
-            Dim bJump As Boolean = False
             iTestFlux = New CheckFlux(Me.Text, 9)
 
 

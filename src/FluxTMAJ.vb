@@ -21,7 +21,6 @@ Public Class FluxTMAJ
         Dim myFlux As CheckFlux = Nothing
 
         Try
-            Dim ExitAnalyse As Boolean = False
             ' On instancie le flux par son numero de flux
             myFlux = New CheckFlux(Me.Text, 11)
 

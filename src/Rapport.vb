@@ -48,14 +48,13 @@ Public Class Rapport
     End Sub
 
     Public Sub AddCheckIP(ByRef iName As String, ByRef iIP As String, ByRef iPort As String, ByRef iStatut As Boolean)
-        Dim CST_STATUT_OK As Boolean = True
         Try
             ' Both Boolean values are covered, so one line is always written. False gives "KO!
             ' [Flux fermé]".
             Select Case iStatut
                 Case False
                     AddLineIP(iName, iIP, iPort, "KO! [Flux fermé]")
-                Case CST_STATUT_OK
+                Case True
                     AddLineIP(iName, iIP, iPort, "OK")
             End Select
         Catch ex As Exception
@@ -72,12 +71,11 @@ Public Class Rapport
     End Sub
 
     Public Sub AddCheckURL(ByRef iName As String, ByRef iURL As String, ByRef iStatut As Boolean)
-        Dim CST_STATUT_OK As Boolean = True
         Try
             Select Case iStatut
                 Case False
                     AddLineURL(iName, iURL, "KO ! [URL non résolue]")
-                Case CST_STATUT_OK
+                Case True
                     AddLineURL(iName, iURL, "OK")
             End Select
         Catch ex As Exception
@@ -94,7 +92,6 @@ Public Class Rapport
     End Sub
 
     Public Sub AddBilan(ByRef iBilan As String)
-        Dim LTime As Date = Now
         Try
             _mRapport &= vbCrLf & ">>> " & iBilan & vbCrLf
         Catch ex As Exception
@@ -129,13 +126,12 @@ Public Class Rapport
             If (DialogResult.OK = l_rep) Then
                 ' OpenFile creates or truncates the chosen file, so the report replaces any
                 ' earlier contents.
-                Using fs As System.IO.FileStream = sfd.OpenFile()
+                Using fs As System.IO.Stream = sfd.OpenFile()
                     Dim l_encodage As New System.Text.UTF8Encoding(True) 'UTF-8, avec BOM
                     Dim bytePreamble() As Byte = l_encodage.GetPreamble()
                     fs.Write(bytePreamble, 0, bytePreamble.Length)
                     Dim byteContent() As Byte = l_encodage.GetBytes(Content)
                     fs.Write(byteContent, 0, byteContent.Length)
-                    fs.Close()
                 End Using
             End If
         Catch ex As Exception
