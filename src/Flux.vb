@@ -20,11 +20,11 @@ Public Class Flux
     Private Sub Flux_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Overrides the placeholder text set in the designer.
-        Lbl_AppliVersion.Text = "Version 3.1"
+        Lbl_AppliVersion.Text = cVersion
 
         ' These labels are set at runtime and replace the designer texts.
-        Lbl_VEHIS_DOMAINE.Text = "Passerelle monétique VEHIS / iWL350 :"
-        Lbl_STELLAIR_DOMAINE.Text = "Serveurs Solution STELLAIR (Prium4 / iWL350) :"
+        Lbl_VEHIS_DOMAINE.Text = VEHIS_DOMAINE & " :"
+        Lbl_STELLAIR_DOMAINE.Text = STELLAIR_DOMAINE & " :"
 
         '========= USER ACCOUNT
         PBar_USER.Visible = False
@@ -38,7 +38,7 @@ Public Class Flux
         Lbl_TMAJ_EnAttente.Visible = True
         Lbl_TMAJ_Encours.Visible = False
         ' Each maximum is the step count for the bar of that domain.
-        InitializeProgressBar(PBar_TMAJ, 11, 1)
+        InitializeProgressBar(PBar_TMAJ, cNbItemsTMAJ, 1)
         Lbl_TMAJ_NOK.Visible = False
         Lbl_TMAJ_OK.Visible = False
         Lbl_TMAJ_ERROR.Visible = False
@@ -47,7 +47,7 @@ Public Class Flux
         '========= SESAM
         Lbl_SESAM_EnAttente.Visible = True
         Lbl_SESAM_EnCours.Visible = False
-        InitializeProgressBar(PBar_SESAM, 3, 1)
+        InitializeProgressBar(PBar_SESAM, cNbItemsSESAM, 1)
         Lbl_SESAM_NOK.Visible = False
         Lbl_SESAM_OK.Visible = False
         Lbl_SESAM_ERROR.Visible = False
@@ -56,7 +56,7 @@ Public Class Flux
         '========= TELIUM
         Lbl_TELIUM_EnAttente.Visible = True
         Lbl_TELIUM_Encours.Visible = False
-        InitializeProgressBar(PBar_TELIUM, 9, 1)
+        InitializeProgressBar(PBar_TELIUM, cNbItemsTELIUM, 1)
         Lbl_TELIUM_NOK.Visible = False
         Lbl_TELIUM_OK.Visible = False
         Lbl_TELIUM_ERROR.Visible = False
@@ -65,7 +65,7 @@ Public Class Flux
         '========= DMP
         Lbl_DMP_EnAttente.Visible = True
         Lbl_DMP_EnCours.Visible = False
-        InitializeProgressBar(PBar_DMP, 1, 1)
+        InitializeProgressBar(PBar_DMP, cNbItemsDMP, 1)
         Lbl_DMP_NOK.Visible = False
         Lbl_DMP_OK.Visible = False
         Lbl_DMP_ERROR.Visible = False
@@ -74,7 +74,7 @@ Public Class Flux
         '========= HELIO
         Lbl_HELIO_EnAttente.Visible = True
         Lbl_HELIO_EnCours.Visible = False
-        InitializeProgressBar(PBar_HELIO, 2, 1)
+        InitializeProgressBar(PBar_HELIO, cNbItemsHELIO, 1)
         Lbl_HELIO_NOK.Visible = False
         Lbl_HELIO_OK.Visible = False
         Lbl_HELIO_ERROR.Visible = False
@@ -83,7 +83,7 @@ Public Class Flux
         '========= DIAP
         Lbl_DIAP_EnAttente.Visible = True
         Lbl_DIAP_EnCours.Visible = False
-        InitializeProgressBar(PBar_DIAP, 6, 1)
+        InitializeProgressBar(PBar_DIAP, cNbItemsDIAP, 1)
         Lbl_DIAP_NOK.Visible = False
         Lbl_DIAP_OK.Visible = False
         Lbl_DIAP_ERROR.Visible = False
@@ -92,7 +92,7 @@ Public Class Flux
         '========= VEHIS
         Lbl_VEHIS_EnAttente.Visible = True
         Lbl_VEHIS_EnCours.Visible = False
-        InitializeProgressBar(PBar_VEHIS, 2, 1)
+        InitializeProgressBar(PBar_VEHIS, cNbItemsVEHIS, 1)
         Lbl_VEHIS_NOK.Visible = False
         Lbl_VEHIS_OK.Visible = False
         Lbl_VEHIS_ERROR.Visible = False
@@ -101,15 +101,15 @@ Public Class Flux
         '========= STELLAIR
         Lbl_STELLAIR_EnAttente.Visible = True
         Lbl_STELLAIR_EnCours.Visible = False
-        InitializeProgressBar(PBar_STELLAIR, 4, 1)
+        InitializeProgressBar(PBar_STELLAIR, cNbItemsSTELLAIR, 1)
         Lbl_STELLAIR_NOK.Visible = False
         Lbl_STELLAIR_OK.Visible = False
         Lbl_STELLAIR_ERROR.Visible = False
         Btn_STELLAIR_Show.Enabled = False
 
         ' Created before the timer starts, so the folder already exists when the analyses run.
-        If (Not My.Computer.FileSystem.DirectoryExists("c:\tmp")) Then
-            My.Computer.FileSystem.CreateDirectory("c:\tmp")
+        If (Not My.Computer.FileSystem.DirectoryExists(cPathAppliTMP)) Then
+            My.Computer.FileSystem.CreateDirectory(cPathAppliTMP)
         End If
 
         Lbl_Traitement.Visible = False

@@ -23,16 +23,16 @@ Public Class FluxDIAP
 
         Try
             'Nouveau Flux
-            MyCheckFlux = New CheckFlux(Me.Text, 6)
+            MyCheckFlux = New CheckFlux(Me.Text, cNbItemsDIAP)
 
             'Serveurs DIAPASON
-            MyCheckFlux.AddItemIP(Me.Label47, "91.208.214.1", "42066", Me.TBx_DIAP_AXIS1_IP, Me.TBx_DIAP_AXIS1_PORT, Me.PBx_DIAP_AXIS1_IP)
-            MyCheckFlux.AddItemIP(Me.Label46, "91.208.214.2", "42066", Me.TBx_DIAP_AXIS2_IP, Me.TBx_DIAP_AXIS2_PORT, Me.PBx_DIAP_AXIS2_IP)
-            MyCheckFlux.AddItemIP(Me.Label48, "87.255.144.221", "8443", Me.TBx_DIAP_PSP_IP, Me.TBx_DIAP_PSP_PORT, Me.PBx_DIAP_PSP_IP)
+            MyCheckFlux.AddItemIP(Me.Label47, DIAP_AXIS1_IP, DIAP_AXIS1_PORT, Me.TBx_DIAP_AXIS1_IP, Me.TBx_DIAP_AXIS1_PORT, Me.PBx_DIAP_AXIS1_IP)
+            MyCheckFlux.AddItemIP(Me.Label46, DIAP_AXIS2_IP, DIAP_AXIS2_PORT, Me.TBx_DIAP_AXIS2_IP, Me.TBx_DIAP_AXIS2_PORT, Me.PBx_DIAP_AXIS2_IP)
+            MyCheckFlux.AddItemIP(Me.Label48, DIAP_PSP_IP, DIAP_PSP_PORT, Me.TBx_DIAP_PSP_IP, Me.TBx_DIAP_PSP_PORT, Me.PBx_DIAP_PSP_IP)
             ' Same gateway address as the line above, checked on a second port with its own row
             ' and icon.
-            MyCheckFlux.AddItemIP(Me.Label48, "87.255.144.221", "49485", Me.TBx_DIAP_PSP_IP2, Me.TBx_DIAP_PSP_PORT2, Me.PBx_DIAP_PSP_IP2)
-            MyCheckFlux.AddItemURL(Me.Label48, "87.255.144.221", "production.simphonie-diapason.com", OutilsIHM.PathFileURL("DIAPPSP"), Me.TBx_DIAP_PSP_URL, Me.PBx_DIAP_PSP_URL)
+            MyCheckFlux.AddItemIP(Me.Label48, DIAP_PSP_IP2, DIAP_PSP_PORT2, Me.TBx_DIAP_PSP_IP2, Me.TBx_DIAP_PSP_PORT2, Me.PBx_DIAP_PSP_IP2)
+            MyCheckFlux.AddItemURL(Me.Label48, DIAP_PSP_IP, DIAP_PSP_URL, OutilsIHM.PathFileURL(DIAP_PSP_Name), Me.TBx_DIAP_PSP_URL, Me.PBx_DIAP_PSP_URL)
             MyCheckFlux.AddItemURL(Me.Lbl_DIAP_ePortal, "91.208.214.21", "eportal.services.ingenico.com", OutilsIHM.PathFileURL("Diapason_ePortal"), Me.TBx_DIAP_ePortal_URL, Me.Pic_DIAP_ePortal)
 
             MyCheckFlux.Analyse(Me, myPBar, iRapport)

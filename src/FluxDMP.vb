@@ -27,10 +27,10 @@ Public Class FluxDMP
             '--------Analyse du DMP--------------
             '------------------------------------
             '--- Création de l'item Flux ---
-            myFlux = New CheckFlux(Me.Text, 1)
+            myFlux = New CheckFlux(Me.Text, cNbItemsDMP)
 
             '--- Configuration des composants de l'IHM --
-            myFlux.AddItemIP(Label52, "87.255.150.215", "4334", TBx_DMP_PROD_IP, TBx_DMP_PROD_PORT, PBx_DMP_PROD_IP)
+            myFlux.AddItemIP(Label52, DMP_PROD_IP, DMP_PROD_PORT, TBx_DMP_PROD_IP, TBx_DMP_PROD_PORT, PBx_DMP_PROD_IP)
 
             '----Lancement du test -----
             myFlux.Analyse(Me, myPBar, iRapport)

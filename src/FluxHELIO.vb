@@ -28,11 +28,11 @@ Public Class FluxHELIO
             '--------Analyse du HELIO------------
             '------------------------------------
             '--- Création de l'item Flux ---
-            myFlux = New CheckFlux(Me.Text, 2)
+            myFlux = New CheckFlux(Me.Text, cNbItemsHELIO)
 
             '--- Configuration des composants de l'IHM --
-            myFlux.AddItemIP(Label50, "91.208.214.1", "42022", TBx_HELIO_AXIS_IP, TBx_HELIO_AXIS_PORT, PBx_HELIO_AXIS_IP)
-            myFlux.AddItemURL(Lbl_HELIO_ePortal, "91.208.214.21", "eportal.services.ingenico.com", OutilsIHM.PathFileURL("Helio_ePortal"), TBx_HELIO_ePortal_URL, Pic_HELIO_ePortal)
+            myFlux.AddItemIP(Label50, HELIO_AXIS_IP, HELIO_AXIS_PORT, TBx_HELIO_AXIS_IP, TBx_HELIO_AXIS_PORT, PBx_HELIO_AXIS_IP)
+            myFlux.AddItemURL(Lbl_HELIO_ePortal, HELIO_ePortal_IP, HELIO_ePortal_URL, OutilsIHM.PathFileURL(HELIO_ePortal_Name), TBx_HELIO_ePortal_URL, Pic_HELIO_ePortal)
 
             '----Lancement du test -----
             myFlux.Analyse(Me, myPBar, iRapport)

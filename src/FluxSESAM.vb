@@ -179,7 +179,7 @@ Public Class FluxSESAM
             If FileIO.FileSystem.DirectoryExists(PathProfil) = True Then
                 ' Matches directories named after the extension ID at any depth under Profiles.
                 Dim ModPath1 = My.Computer.FileSystem.GetDirectories(PathProfil,
-                        FileIO.SearchOption.SearchAllSubDirectories, "CPS2ter-2020_Firefox@asipsante.fr")
+                        FileIO.SearchOption.SearchAllSubDirectories, FF_PlugIn_Name)
                 If ModPath1.Count > 0 Then
                     oPresent = True
                 End If

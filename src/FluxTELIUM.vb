@@ -18,63 +18,63 @@ Public Class FluxTELIUM
         Dim iTestFlux As CheckFlux = Nothing
 
         Try
-            iTestFlux = New CheckFlux(Me.Text, 9)
+            iTestFlux = New CheckFlux(Me.Text, cNbItemsTELIUM)
 
 
             ' Test flux ' APPLICATIONS TELIUM TVM, HPE (INGESTATE bases via TMS)  ' TMS en ISP INTG 
             With iTestFlux
                 .AddItemIP(Label57, "203.0.113.10" _
-                           , "4334" _
+                           , TELIUM_INGESTATE_PROD_PORT _
                            , TBx_TELIUM_INGESTATE_PROD_IP _
                            , TBx_TELIUM_INGESTATE_PROD_PORT _
                            , PBx_TELIUM_INGESTATE_PROD_IP)
 
 
                 .AddItemIP(Lbl_INGESTATE_PROD2, "203.0.113.11" _
-                           , "4334" _
+                           , INGESTATE_PROD2_PORT _
                            , TBx_INGESTATE_PROD2_IP _
                            , TBx_INGESTATE_PROD2_PORT _
                            , PBx_INGESTATE_PROD2_IP)
 
 
                 .AddItemIP(Label23, "203.0.113.12" _
-                           , "4334" _
+                           , TELIUM_INGESTATE_INTG_PORT _
                            , TBx_TELIUM_INGESTATE_INTG_IP _
                            , TBx_TELIUM_INGESTATE_INTG_PORT _
                            , PBx_TELIUM_INGESTATE_INTG_IP)
 
                 .AddItemIP(Label61, "203.0.113.13" _
-                           , "7004" _
+                           , TELIUM_P2PEAXIS_PORT _
                            , TBx_TELIUM_P2PEAXIS_IP _
                            , TBx_TELIUM_P2PEAXIS_PORT _
                            , PBx_TELIUM_P2PEAXIS_IP)
 
                 .AddItemIP(Label3, "203.0.113.13" _
-                           , "7035" _
+                           , TELIUM_P2PEAXIS2_PORT _
                            , TBx_TELIUM_P2PEAXIS2_IP _
                            , TBx_TELIUM_P2PEAXIS2_PORT _
                            , PBx_TELIUM_P2PEAXIS2_IP)
 
                 .AddItemIP(Label5, "203.0.113.14" _
-                           , "7019" _
+                           , TELIUM_RKITL4_NEW_PORT _
                            , TBx_TELIUM_RKITL4_NEW_IP _
                            , TBx_TELIUM_RKITL4_NEW_PORT _
                            , PBx_TELIUM_RKITL4_NEW_IP)
 
                 .AddItemIP(Label59, "203.0.113.13" _
-                           , "7019" _
+                           , TELIUM_RKITL4_PORT _
                            , TBx_TELIUM_RKITL4_IP _
                            , TBx_TELIUM_RKITL4_PORT _
                            , PBx_TELIUM_RKITL4_IP)
 
                 .AddItemIP(Lbl_IngeTrust, "203.0.113.15" _
-                           , "12050" _
+                           , INGETRUST_PORT _
                            , TBx_IngeTrust_IP _
                            , TBx_IngeTrust_PORT _
                            , Pic_IngeTrust)
 
                 .AddItemIP(Label7, "203.0.113.11" _
-                           , "6001" _
+                           , TELIUM_RKITL4_TETRA_PORT _
                            , TBx_TELIUM_RKITL4_TETRA_IP _
                            , TBx_TELIUM_RKITL4_TETRA_PORT _
                            , PBx_TELIUM_RKITL4_TETRA_IP)

@@ -22,27 +22,27 @@ Public Class FluxTMAJ
 
         Try
             ' On instancie le flux par son numero de flux
-            myFlux = New CheckFlux(Me.Text, 11)
+            myFlux = New CheckFlux(Me.Text, cNbItemsTMAJ)
 
             ' On ajoute les destinations
-            myFlux.AddItemIP(Me.Label41, "93.174.146.11", "4334", Me.TBx_GIETMAJ4_IP, Me.TBx_GIETMAJ4_PORT, Me.PBx_TMAJ4_IP)
+            myFlux.AddItemIP(Me.Label41, TMAJ4_IP, TMAJ4_PORT, Me.TBx_GIETMAJ4_IP, Me.TBx_GIETMAJ4_PORT, Me.PBx_TMAJ4_IP)
             ' Each URL entry reuses the label and IP of the IP entry above it, so both results
             ' appear on the same screen row.
-            myFlux.AddItemURL(Me.Label41, "93.174.146.11", "pmaj-osi.sesam-vitale.fr", OutilsIHM.PathFileURL("TMAJ4"), Me.TBx_GIETMAJ4_URL, Me.PBx_GIETMAJ4_URL)
+            myFlux.AddItemURL(Me.Label41, TMAJ4_IP, TMAJ4_URL, OutilsIHM.PathFileURL(TMAJ4_Name), Me.TBx_GIETMAJ4_URL, Me.PBx_GIETMAJ4_URL)
             ' The PXv2 row has an IP check only, with no URL.
-            myFlux.AddItemIP(Me.Label27, "203.0.113.13", "4334", Me.TBx_GIE_IP, Me.TBx_GIE_PORT, Me.PBx_GIE_IP)
-            myFlux.AddItemIP(Me.Label64, "93.174.146.12", "4334", Me.TBx_TMAJ4Exp_IP, Me.TBx_TMAJ4Exp_Port, Me.Pic_TMAJ4Exp_IP)
-            myFlux.AddItemURL(Me.Label64, "93.174.146.12", "pmaj-osi-experim.sesam-vitale.fr", OutilsIHM.PathFileURL("TMAJ4Exp"), Me.TBx_TMAJ4Exp_URL, Me.Pic_TMAJ4Exp_URL)
+            myFlux.AddItemIP(Me.Label27, "203.0.113.13", TMAJ4PXV2_PORT, Me.TBx_GIE_IP, Me.TBx_GIE_PORT, Me.PBx_GIE_IP)
+            myFlux.AddItemIP(Me.Label64, TMAJ4Exp_IP, TMAJ4Exp_PORT, Me.TBx_TMAJ4Exp_IP, Me.TBx_TMAJ4Exp_Port, Me.Pic_TMAJ4Exp_IP)
+            myFlux.AddItemURL(Me.Label64, TMAJ4Exp_IP, TMAJ4Exp_URL, OutilsIHM.PathFileURL(TMAJ4Exp_Name), Me.TBx_TMAJ4Exp_URL, Me.Pic_TMAJ4Exp_URL)
 
 
-            myFlux.AddItemIP(Me.Label36, "203.0.113.10", "4334", Me.TBx_IngeTmaj_IP, Me.TBx_IngeTmaj_PORT, Me.PBx_IngeTmaj_IP)
-            myFlux.AddItemURL(Me.Label36, "203.0.113.10", "servicepxv3-prod.editeur.example", OutilsIHM.PathFileURL("IngeTmaj"), Me.TBx_IngeTmaj_URL, Me.PBx_IngeTmaj_URL)
+            myFlux.AddItemIP(Me.Label36, "203.0.113.10", IngeTmaj_PORT, Me.TBx_IngeTmaj_IP, Me.TBx_IngeTmaj_PORT, Me.PBx_IngeTmaj_IP)
+            myFlux.AddItemURL(Me.Label36, "203.0.113.10", "servicepxv3-prod.editeur.example", OutilsIHM.PathFileURL(IngeTmaj_Name), Me.TBx_IngeTmaj_URL, Me.PBx_IngeTmaj_URL)
             ' logiquement il existe une Back-up (infra différente avec autre IP source) mais aucune adresse de
             ' communiquée...(même destination, même port !!)
-            myFlux.AddItemIP(Me.Label38, "203.0.113.11", "4334", Me.TBx_IngeTmajBck_IP, Me.TBx_IngeTmajBck_PORT, Me.PBx_IngeTmajBck_IP)
-            myFlux.AddItemURL(Me.Label38, "203.0.113.11", "servicepxv3-back.editeur.example", OutilsIHM.PathFileURL("IngeTmajBck"), Me.TBx_IngeTmajBck_URL, Me.PBx_IngeTmajBck_URL)
-            myFlux.AddItemIP(Me.Label32, "203.0.113.12", "4334", Me.TBx_IngeTmajIntg_IP, Me.TBx_IngeTmajIntg_PORT, Me.PBx_IngeTmajIntg_IP)
-            myFlux.AddItemURL(Me.Label32, "203.0.113.12", "servicepxv3-int.editeur.example", OutilsIHM.PathFileURL("IngeTmajIntg"), Me.TBx_IngeTmajIntg_URL, Me.PBx_IngeTmajIntg_URL)
+            myFlux.AddItemIP(Me.Label38, "203.0.113.11", IngeTmajBck_PORT, Me.TBx_IngeTmajBck_IP, Me.TBx_IngeTmajBck_PORT, Me.PBx_IngeTmajBck_IP)
+            myFlux.AddItemURL(Me.Label38, "203.0.113.11", "servicepxv3-back.editeur.example", OutilsIHM.PathFileURL(IngeTmajBck_Name), Me.TBx_IngeTmajBck_URL, Me.PBx_IngeTmajBck_URL)
+            myFlux.AddItemIP(Me.Label32, "203.0.113.12", IngeTmajIntg_PORT, Me.TBx_IngeTmajIntg_IP, Me.TBx_IngeTmajIntg_PORT, Me.PBx_IngeTmajIntg_IP)
+            myFlux.AddItemURL(Me.Label32, "203.0.113.12", "servicepxv3-int.editeur.example", OutilsIHM.PathFileURL(IngeTmajIntg_Name), Me.TBx_IngeTmajIntg_URL, Me.PBx_IngeTmajIntg_URL)
 
 
             ' On lance l'analyse : 

@@ -9,9 +9,8 @@ Public Class Rapport
     Public Sub New()
         Dim LTime As Date = Now
         Try
-            ' The header repeats mAppli.cVersion as literal text, so change both together. The
-            ' date and time follow the current culture's format.
-            _mRapport = "Rapport Test Flux Lanberen" & vbCrLf & "Version 3.1" & vbCrLf & "Analyse du " & LTime.ToShortDateString & " à " & LTime.ToLongTimeString & vbCrLf
+            ' The date and time follow the current culture's format.
+            _mRapport = "Rapport " & cName & vbCrLf & cVersion & vbCrLf & "Analyse du " & LTime.ToShortDateString & " à " & LTime.ToLongTimeString & vbCrLf
         Catch ex As Exception
             ' Failures are rethrown as a plain Exception carrying only the message, so callers
             ' must catch Exception.
