@@ -4,7 +4,7 @@ Public Class FluxDMP
     End Sub
 
     ''' <summary>
-    ''' Closing only hides the form, so the instance and its controls stay usable for later
+    ''' A user close only hides the form, so the instance and its controls stay usable for later
     ''' analyses.
     ''' </summary>
     Private Sub FluxDMP_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing

@@ -5,7 +5,7 @@ Public Class FluxHELIO
     End Sub
 
     ''' <summary>
-    ''' Closing only hides the form, keeping the instance and its controls for later analyses.
+    ''' A user close only hides the form, keeping the instance and its controls for later analyses.
     ''' </summary>
     Private Sub FluxHELIO_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If e.CloseReason = CloseReason.UserClosing Then

@@ -2,8 +2,8 @@ Public Class FluxTELIUM
 
 
     ''' <summary>
-    ''' Closing is cancelled and the form only hidden, so its controls survive and AnalyseDomaine
-    ''' can be called again on the same instance.
+    ''' A user close is cancelled and the form only hidden, so its controls survive and
+    ''' AnalyseDomaine can be called again on the same instance.
     ''' </summary>
     Private Sub FluxTELIUM_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         If e.CloseReason = CloseReason.UserClosing Then
