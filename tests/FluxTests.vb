@@ -9,7 +9,7 @@ Public Class FluxTests
     Public Sub Flux_AnalyseLesHuitDomaines()
         Environment.SetEnvironmentVariable("TESTFLUX_IP", "127.0.0.1")
         FileIO.FileSystem.CreateDirectory(cPathAppliTMP)
-        Dim oFichierBloque As New IO.FileStream(OutilsIHM.PathFileURL("Helio_ePortal"), IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
+        Dim oFichierBloque As New IO.FileStream(OutilsIHM.PathFileURL(HELIO_ePortal_Name), IO.FileMode.Create, IO.FileAccess.Write, IO.FileShare.None)
         Dim oFlux As New Flux()
         Try
             oFlux.Show()
